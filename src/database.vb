@@ -1,0 +1,75 @@
+Imports System.IO
+Imports Npgsql
+
+''' <summary>
+''' The program's shared state and its database operations. PostgreSQL stands in both for the
+''' Oracle database (GETCON, GETCOM, datatab) and for the Access database of photos (connecte, con,
+''' del, imag, imagread, data, img); My.Settings.ConnectionString points at it.
+''' </summary>
+Module database
+    Dim cn As NpgsqlConnection
+    Public datatab As New DataTable
+    Public con As NpgsqlConnection
+    Public data As Byte()
+    Public img As Image
+    Public qry As String
+    ' The last accepted text of the boxes whose handlers put it back when too long.
+    Public a As String
+    Public mobb, cont As Double
+
+    ''' <summary>
+    ''' Opens the connection to the main database once. GETCOM calls it too, since it can run before
+    ''' Form1_Load does.
+    ''' </summary>
+    Public Sub GETCON()
+        If cn Is Nothing Then
+            cn = New NpgsqlConnection(My.Settings.ConnectionString)
+            cn.Open()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Runs any statement: a select fills datatab, the rest just run. Errors reach the caller.
+    ''' </summary>
+    Public Sub GETCOM(ByVal sql As String)
+        GETCON()
+        datatab = New DataTable
+        Using adapter As New NpgsqlDataAdapter(sql, cn)
+            adapter.Fill(datatab)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Opens con, the connection to the photos, which the caller closes.
+    ''' </summary>
+    Public Sub connecte()
+        con = New NpgsqlConnection(My.Settings.ConnectionString)
+        con.Open()
+    End Sub
+
+    Public Sub del(ByVal sql As String)
+        Using command As New NpgsqlCommand(sql, con)
+            command.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Runs the given insert, whose @img parameter takes data.
+    ''' </summary>
+    Public Sub imag(ByVal sql As String)
+        Using command As New NpgsqlCommand(sql, con)
+            command.Parameters.AddWithValue("img", data)
+            command.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Loads into img the IMG column of the row the query selects; Nothing when there is none.
+    ''' </summary>
+    Public Sub imagread(ByVal sql As String)
+        img = Nothing
+        Using command As New NpgsqlCommand(sql, con), reader = command.ExecuteReader()
+            If reader.Read() Then img = Image.FromStream(New MemoryStream(CType(reader("img"), Byte())))
+        End Using
+    End Sub
+End Module
