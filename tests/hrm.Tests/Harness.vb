@@ -1,0 +1,72 @@
+Imports System.IO
+Imports System.Reflection
+Imports Npgsql
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs each test against the test database, loaded afresh from the schema file with one employee,
+''' on Form1 as the program builds it, and answers the message boxes the form opens.
+''' </summary>
+Public MustInherit Class Harness
+    Implements IDisposable
+
+    Const TestDatabase As String = "Host=localhost;Database=hrm_test;Username=hrm;Password=hrm"
+    Protected form As hrm.Form1
+    ' What each message box said, in order, and the buttons to press, the first when none is left.
+    Protected ReadOnly messages As New List(Of String)
+    Protected ReadOnly replies As New Queue(Of DialogResult)
+    ReadOnly answering As New Timer With {.Interval = 50}
+
+    Protected Sub New()
+        hrm.My.MySettings.Default("ConnectionString") = TestDatabase
+        Dim schema = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "schema.sql"))
+        Execute("DROP SCHEMA public CASCADE; CREATE SCHEMA public; " & schema)
+        Execute("INSERT INTO PERSONAL_DETAIL VALUES ('JOCO', 'JOHN', 'JACK', 'MAIN STREET', 'MAIN STREET', 30, 1234567, 9876543210, '1980-01-02', '2011-03-21', 'COMPUTER', 'MANAGER', 5000)")
+        Execute("INSERT INTO IMGTABLE VALUES ('JOCO', 'JOHN', @img)", File.ReadAllBytes(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "IMAGE", "CLICK.JPG")))
+        Dim textField = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic).GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        AddHandler answering.Tick,
+            Sub()
+                For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().DeclaringType Is GetType(MessageBox) AndAlso f.Visible).ToList()
+                    messages.Add(CStr(textField.GetValue(box)))
+                    Dim buttons = box.Controls.OfType(Of Button)()
+                    If replies.Count > 0 Then buttons = buttons.Where(Function(b) b.DialogResult = replies.Peek())
+                    If replies.Count > 0 Then replies.Dequeue()
+                    buttons.First().PerformClick()
+                Next
+            End Sub
+        answering.Start()
+        form = hrm.My.MyProject.Forms.Form1
+        form.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+        answering.Dispose()
+    End Sub
+
+    Protected Sub Execute(ByVal sql As String, Optional ByVal img As Byte() = Nothing)
+        Using connection As New NpgsqlConnection(TestDatabase), command As New NpgsqlCommand(sql, connection)
+            connection.Open()
+            If img IsNot Nothing Then command.Parameters.AddWithValue("img", img)
+            command.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Protected Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+        Dim table As New DataTable
+        Using connection As New NpgsqlConnection(TestDatabase), adapter As New NpgsqlDataAdapter(sql, connection)
+            For i = 0 To values.Length - 1
+                adapter.SelectCommand.Parameters.AddWithValue("p" & i, values(i))
+            Next
+            adapter.Fill(table)
+        End Using
+        Return table
+    End Function
+
+    Protected Function Count(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+        Return CInt(Query(sql, values).Rows(0)(0))
+    End Function
+
+End Class
