@@ -105,6 +105,13 @@ Partial Public Class Form1
                     qyr = "insert into PERSONAL_DETAIL values('" & UID.Text & "','" & NAM.Text.ToUpper & "','" & FNAME.Text.ToUpper & "','" & ADDE.Text.ToUpper & "','" & MAD.Text.ToUpper & "'," & AGE.Text & "," & TEL.Text & "," & MOB.Text & ",to_date('" & DateTimePicker1.Value & "','mm,dd,yy'),to_date('" & DateTimePicker2.Value & "','mm,dd,yy'),'" & ComboBox1.SelectedItem.ToUpper & "','" & ComboBox5.SelectedItem.ToUpper() & "'," & SAL.Text & ")"
                     GETCOM(qyr)
                     timeadd.Enabled = True
+                    connecte()
+                    Dim mystream As New FileStream(path, FileMode.Open, FileAccess.Read)
+                    Dim br As New BinaryReader(mystream)
+                    data = br.ReadBytes(mystream.Length)
+                    qry = "insert into imgtable values('" & UID.Text & "','" & NAM.Text & "',@img)"
+                    imag(qry)
+                    con.Close()
                 End If
 
             End If
@@ -112,13 +119,6 @@ Partial Public Class Form1
             UID.Clear()
             MsgBox(ex.Message())
         End Try
-        connecte()
-        Dim mystream As New FileStream(path, FileMode.Open, FileAccess.Read)
-        Dim br As New BinaryReader(mystream)
-        data = br.ReadBytes(mystream.Length)
-        qry = "insert into imgtable values('" & UID.Text & "','" & NAM.Text & "',@img)"
-        imag(qry)
-        con.Close()
 
         GETCOM("SELECT * FROM PERSONAL_DETAIL")
 
@@ -146,10 +146,10 @@ Partial Public Class Form1
         t6sal.Enabled = False
     End Sub
 
-    Private Sub DateTimePicker1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.TextChanged
+    Private Sub DateTimePicker1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.TextChanged, DateTimePicker1.ValueChanged
 
 
-        Dim bday As Date = DateTimePicker1.Text
+        Dim bday As Date = DateTimePicker1.Value
         Dim years As Integer = Today.Year - bday.Year
         If Today.Month < bday.Month Then
             years -= 1

@@ -307,6 +307,7 @@ p1:
     Private Sub ADDNEW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADDNEW.Click
         ADNEW = True
         UID.Clear()
+        c = ""
         NAM.Clear()
         FNAME.Clear()
         ADDE.Clear()
@@ -314,7 +315,7 @@ p1:
         TEL.Clear()
         MOB.Clear()
         ComboBox1.Text = "SELECT ONE"
-        ComboBox1.Text = "SELECT ONE"
+        ComboBox5.Text = "SELECT ONE"
         SAL.Clear()
 
         ADNEW = False

@@ -1766,7 +1766,7 @@ Partial Class Form1
         Me.T9MONTH.BackColor = System.Drawing.Color.BurlyWood
         Me.T9MONTH.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T9MONTH.FormattingEnabled = True
-        Me.T9MONTH.Items.AddRange(New Object() {"jan", "feb", "mar", "apr", "may", "jun", "jul", "aug", "sep", "nov", "dec"})
+        Me.T9MONTH.Items.AddRange(New Object() {"jan", "feb", "mar", "apr", "may", "jun", "jul", "aug", "sep", "oct", "nov", "dec"})
         Me.T9MONTH.Location = New System.Drawing.Point(105, 117)
         Me.T9MONTH.Name = "T9MONTH"
         Me.T9MONTH.Size = New System.Drawing.Size(121, 23)

@@ -17,6 +17,8 @@ Public MustInherit Class Harness
     Protected ReadOnly messages As New List(Of String)
     Protected ReadOnly replies As New Queue(Of DialogResult)
     ReadOnly answering As New Timer With {.Interval = 50}
+    ' The photo that the file dialog picks.
+    Protected ReadOnly photo As String = Path.Combine(Path.GetTempPath(), "hrm-photo.png")
 
     Protected Sub New()
         hrm.My.MySettings.Default("ConnectionString") = TestDatabase
@@ -27,15 +29,23 @@ Public MustInherit Class Harness
         Dim textField = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic).GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         AddHandler answering.Tick,
             Sub()
+                For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().DeclaringType Is GetType(CommonDialog) AndAlso f.Visible).ToList()
+                    dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = photo
+                    Dim open = dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open")
+                    dialog.BeginInvoke(New Action(AddressOf open.PerformClick))
+                Next
                 For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().DeclaringType Is GetType(MessageBox) AndAlso f.Visible).ToList()
                     messages.Add(CStr(textField.GetValue(box)))
                     Dim buttons = box.Controls.OfType(Of Button)()
                     If replies.Count > 0 Then buttons = buttons.Where(Function(b) b.DialogResult = replies.Peek())
                     If replies.Count > 0 Then replies.Dequeue()
-                    buttons.First().PerformClick()
+                    box.BeginInvoke(New Action(AddressOf buttons.First().PerformClick))
                 Next
             End Sub
         answering.Start()
+        Using image As New Bitmap(2, 2)
+            image.Save(photo, Imaging.ImageFormat.Png)
+        End Using
         form = hrm.My.MyProject.Forms.Form1
         form.Show()
         Application.DoEvents()
@@ -44,6 +54,28 @@ Public MustInherit Class Harness
     Public Sub Dispose() Implements IDisposable.Dispose
         form.Dispose()
         answering.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Logs in with the seeded login, then opens each tab page in turn, as a user clicks through.
+    ''' </summary>
+    Protected Sub Open(ByVal ParamArray pages() As TabPage)
+        If form.GroupBox10.Visible Then
+            form.TextBox1.Text = "admin"
+            form.TextBox2.Text = "admin"
+            form.Button8.PerformClick()
+        End If
+        For Each page In pages
+            CType(page.Parent, TabControl).SelectedTab = page
+        Next
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a control that has no PerformClick, such as a picture box.
+    ''' </summary>
+    Protected Shared Sub Click(ByVal control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
     Protected Sub Execute(ByVal sql As String, Optional ByVal img As Byte() = Nothing)
