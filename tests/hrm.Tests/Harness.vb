@@ -46,6 +46,14 @@ Public MustInherit Class Harness
         Using image As New Bitmap(2, 2)
             image.Save(photo, Imaging.ImageFormat.Png)
         End Using
+        Reload()
+    End Sub
+
+    ''' <summary>
+    ''' Starts Form1 again, so that its lists are filled from what the test stored.
+    ''' </summary>
+    Protected Sub Reload()
+        form?.Dispose()
         form = hrm.My.MyProject.Forms.Form1
         form.Show()
         Application.DoEvents()

@@ -3,9 +3,15 @@ Public Class StartTests
 
     <Fact>
     Public Sub OpensAtTheLoginPanelWithTheListsFilled()
+        Execute("INSERT INTO EMP_ATTENDANC (EMPID, NAME, DAT, ATTENDANC, OVERTIME) VALUES ('JOCO', 'JOHN', '2011-05-12', 'P', 2)")
+        Execute("INSERT INTO EMP_APPRAISAL VALUES ('JOCO', 'JOHN', 'MANAGER', 'COMPUTER', 'Good')")
+        Reload()
         Assert.True(form.GroupBox10.Visible)
         Assert.False(form.TabControl1.Visible)
-        Assert.Contains("JOCO", form.ListBox1.Items.Cast(Of String)())
+        For Each list In {form.ListBox1.Items, form.ListBox3.Items, form.ListBox4.Items}
+            Assert.Contains("JOCO", list.Cast(Of String)())
+        Next
+        Assert.Equal({"may"}, form.ComboBox10.Items.Cast(Of String)())
         Assert.Equal(Now.Month, form.ComboBox7.Items.Count)
         Dim title = form.Text
         Dim until = Now.AddSeconds(2)
