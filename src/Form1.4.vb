@@ -270,7 +270,7 @@ Partial Public Class Form1
             ' When no vacancy row exists for this department and position, Rows.Item(0) throws.
             ' The Catch then treats the count as 0 and enables only adding.
             TextBox15.Text = Trim(datatab.Rows.Item(0)("NO_VACC").ToString)
-            DateTimePicker4.Text = Trim(datatab.Rows.Item(0)("DEADLINE").ToString)
+            DateTimePicker4.Value = datatab.Rows.Item(0)("DEADLINE")
             ' A stored count of zero or less removes the row as soon as it is loaded.
             If Val(TextBox15.Text) <= 0 Then
                 CMD.GETCOM("delete from EMP_VACANCIES where dept='" & SqlEscape(ComboBox4.SelectedItem) & "' and position= '" & SqlEscape(ComboBox3.SelectedItem) & "'")
@@ -306,7 +306,7 @@ Partial Public Class Form1
         Try
             CMD.GETCOM("select * from EMP_VACANCIES where dept='" & SqlEscape(ComboBox4.SelectedItem) & "' and position= '" & SqlEscape(ComboBox3.SelectedItem) & "'")
             TextBox15.Text = Trim(datatab.Rows.Item(0)("NO_VACC").ToString)
-            DateTimePicker4.Text = Trim(datatab.Rows.Item(0)("DEADLINE").ToString)
+            DateTimePicker4.Value = datatab.Rows.Item(0)("DEADLINE")
             If Val(TextBox15.Text) <= 0 Then
                 CMD.GETCOM("delete from EMP_VACANCIES where dept='" & SqlEscape(ComboBox4.SelectedItem) & "' and position= '" & SqlEscape(ComboBox3.SelectedItem) & "'")
                 MsgBox("deleted")
