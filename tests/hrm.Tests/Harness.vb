@@ -30,7 +30,6 @@ Public MustInherit Class Harness
         AddHandler answering.Tick,
             Sub()
                 For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().DeclaringType Is GetType(CommonDialog) AndAlso f.Visible).ToList()
-                    dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = photo
                     Dim open = dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open")
                     dialog.BeginInvoke(New Action(AddressOf open.PerformClick))
                 Next
@@ -80,9 +79,11 @@ Public MustInherit Class Harness
     End Sub
 
     ''' <summary>
-    ''' Clicks a control that has no PerformClick, such as a picture box.
+    ''' Clicks a control that has no PerformClick, such as a picture box; a file dialog that this
+    ''' opens is answered with photo, as a user types its path.
     ''' </summary>
-    Protected Shared Sub Click(ByVal control As Control)
+    Protected Sub Click(ByVal control As Control)
+        form.OpenFileDialog1.FileName = photo
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
