@@ -17,8 +17,9 @@ Public MustInherit Class Harness
     Protected ReadOnly messages As New List(Of String)
     Protected ReadOnly replies As New Queue(Of DialogResult)
     ReadOnly answering As New Timer With {.Interval = 50}
-    ' The photo that the file dialog picks.
-    Protected ReadOnly photo As String = Path.Combine(Path.GetTempPath(), "hrm-photo.png")
+    ' The photo that the file dialog picks, alone in its folder, and how long the dialog has been open.
+    Protected ReadOnly photo As String = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "hrm-photo")).FullName, "photo.png")
+    Dim dialogTicks As Integer
 
     Protected Sub New()
         hrm.My.MySettings.Default("ConnectionString") = TestDatabase
@@ -29,9 +30,14 @@ Public MustInherit Class Harness
         Dim textField = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic).GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         AddHandler answering.Tick,
             Sub()
+                ' The dialog reads the folder on a thread of its own: it is answered once that is done.
                 For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().DeclaringType Is GetType(CommonDialog) AndAlso f.Visible).ToList()
-                    Dim open = dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open")
-                    dialog.BeginInvoke(New Action(AddressOf open.PerformClick))
+                    dialogTicks += 1
+                    If dialogTicks = 20 Then
+                        Dim open = dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open")
+                        dialog.BeginInvoke(New Action(AddressOf open.PerformClick))
+                        dialogTicks = 0
+                    End If
                 Next
                 For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().DeclaringType Is GetType(MessageBox) AndAlso f.Visible).ToList()
                     messages.Add(CStr(textField.GetValue(box)))
