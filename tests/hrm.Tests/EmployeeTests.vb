@@ -40,6 +40,9 @@ Public Class EmployeeTests
         form.ADDNEW.PerformClick()
         Assert.Equal("", form.NAM.Text)
         Assert.Equal("SELECT ONE", form.ComboBox5.Text)
+        FillNewEmployee("PAUL", "PURCHASE")
+        form.IDGENERATE.PerformClick()
+        Assert.Equal("PAPU", form.UID.Text)
     End Sub
 
     <Fact>
