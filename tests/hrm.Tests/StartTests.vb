@@ -34,4 +34,10 @@ Public Class StartTests
         Assert.False(form.GroupBox10.Visible)
         Assert.True(form.TabControl1.Visible)
     End Sub
+
+    <Fact>
+    Public Sub Button15ClosesTheProgram()
+        form.Button15.PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
 End Class
