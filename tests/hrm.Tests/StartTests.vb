@@ -36,8 +36,32 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub Button15ClosesTheProgram()
+    Public Sub Button15ClosesTheProgramWithNoMessage()
         form.Button15.PerformClick()
         Assert.True(form.IsDisposed)
+        Assert.Empty(messages)
+    End Sub
+
+    <Fact>
+    Public Sub AnErrorThatNothingCatchesIsShownAndTheProgramGoesOn()
+        ' A day outside the picker's range, as Mono's calendar lets a user click, while the program runs as it starts.
+        Dim joining = form.DateTimePicker2.Value
+        Dim wentOn = False
+        Using picking As New Timer With {.Enabled = True}, checking As New Timer With {.Enabled = True, .Interval = 1000}
+            AddHandler picking.Tick,
+                Sub()
+                    picking.Stop()
+                    form.DateTimePicker2.Value = form.DateTimePicker2.MaxDate.AddDays(1)
+                End Sub
+            AddHandler checking.Tick,
+                Sub()
+                    checking.Stop()
+                    wentOn = Not form.IsDisposed AndAlso form.DateTimePicker2.Value = joining
+                    form.Button15.PerformClick()
+                End Sub
+            hrm.My.MyProject.Application.Run({})
+        End Using
+        Assert.True(wentOn)
+        Assert.Contains("MaxDate", messages.Single())
     End Sub
 End Class
