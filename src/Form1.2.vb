@@ -73,7 +73,7 @@ Partial Public Class Form1
         ComboBox7.Items.Clear()
         ComboBox15.Items.Clear()
         For c As Integer = 1 To Now.Month
-            dt = CStr("" & c & " / 1 / 2011")
+            dt = DateSerial(2011, c, 1)
             ComboBox7.Items.Add(Format(dt, "MMM"))
             ComboBox15.Items.Add(Format(dt, "MMM"))
 
@@ -102,15 +102,16 @@ Partial Public Class Form1
 
                     MsgBox("Field should not be empty", vbInformation, "Message")
                 Else
-                    qyr = "insert into PERSONAL_DETAIL values('" & UID.Text & "','" & NAM.Text.ToUpper & "','" & FNAME.Text.ToUpper & "','" & ADDE.Text.ToUpper & "','" & MAD.Text.ToUpper & "'," & AGE.Text & "," & TEL.Text & "," & MOB.Text & ",to_date('" & DateTimePicker1.Value & "','mm,dd,yy'),to_date('" & DateTimePicker2.Value & "','mm,dd,yy'),'" & ComboBox1.SelectedItem.ToUpper & "','" & ComboBox5.SelectedItem.ToUpper() & "'," & SAL.Text & ")"
-                    GETCOM(qyr)
+                    qyr = "insert into PERSONAL_DETAIL values(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12)"
+                    GETCOM(qyr, UID.Text, NAM.Text.ToUpper, FNAME.Text.ToUpper, ADDE.Text.ToUpper, MAD.Text.ToUpper, AGE.Text, TEL.Text, MOB.Text, DateTimePicker1.Value, DateTimePicker2.Value, ComboBox1.SelectedItem.ToUpper, ComboBox5.SelectedItem.ToUpper(), SAL.Text)
                     timeadd.Enabled = True
                     connecte()
                     Dim mystream As New FileStream(path, FileMode.Open, FileAccess.Read)
                     Dim br As New BinaryReader(mystream)
                     data = br.ReadBytes(mystream.Length)
-                    qry = "insert into imgtable values('" & UID.Text & "','" & NAM.Text & "',@img)"
-                    imag(qry)
+                    br.Close()
+                    qry = "insert into imgtable values(@p0,@p1,@img)"
+                    imag(qry, UID.Text, NAM.Text)
                     con.Close()
                 End If
 
@@ -165,7 +166,7 @@ Partial Public Class Form1
     Private Sub DateTimePicker1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles DateTimePicker1.Validating
         If Val(AGE.Text) < 18 Then
             MsgBox("Age should be minimum 18 yrs")
-            DateTimePicker1.Focus()
+            e.Cancel = True
         End If
     End Sub
     Private Sub IDGENERATE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IDGENERATE.Click
@@ -179,7 +180,7 @@ Partial Public Class Form1
             Try
                 f = False
                 Dim str(datatab.Rows.Count) As String
-                If c = "" Then
+                If Not c.StartsWith((NAM.Text(0) & NAM.Text(1) & ComboBox1.SelectedItem(0) & ComboBox1.SelectedItem(1)).ToUpper) Then
 
                     c = (NAM.Text(0) & NAM.Text(1) & ComboBox1.SelectedItem(0) & ComboBox1.SelectedItem(1)).ToString
                     c = c.ToUpper
@@ -230,13 +231,12 @@ Partial Public Class Form1
 
     Private Sub TabPage6_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage6.GotFocus
 
-
-        MsgBox("DSFasdfasdfa")
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
 
         GETCOM("Select * from personal_detail where empid='" & ListBox1.SelectedItem & "'")
+        If datatab.Rows.Count = 0 Then Exit Sub
         t6name.Text = Trim(datatab.Rows(0).Item("name").ToString)
         lname.Text = t6name.Text
         fnam.Text = Trim(datatab.Rows(0).Item("fname").ToString)

@@ -5,7 +5,7 @@ Partial Public Class Form1
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If action = "e" Then
-            CMD.GETCOM("update personal_detail set name='" & t6name.Text & "',fname='" & fnam.Text & "',address='" & padd.Text & "',madd='" & ladd.Text & "',age=" & ag.Text & ",telephone=" & t6tel.Text & ",mobno=" & mo.Text & ",dob=to_date('" & dob.Value & "','mm,dd,yy'),hiredate=to_date('" & doj.Value & "','mm,dd,yy'),dept='" & ComboBox9.SelectedItem & "',degianation='" & ComboBox8.SelectedItem & "',salary=" & t6sal.Text & " where empid='" & ListBox1.SelectedItem & "'")
+            CMD.GETCOM("update personal_detail set name=@p0,fname=@p1,address=@p2,madd=@p3,age=@p4,telephone=@p5,mobno=@p6,dob=@p7,hiredate=@p8,dept=@p9,degianation=@p10,salary=@p11 where empid=@p12", t6name.Text, fnam.Text, padd.Text, ladd.Text, ag.Text, t6tel.Text, mo.Text, dob.Value, doj.Value, ComboBox9.SelectedItem, ComboBox8.SelectedItem, t6sal.Text, ListBox1.SelectedItem)
             t6name.Enabled = False
             fnam.Enabled = False
             ladd.Enabled = False
@@ -41,9 +41,10 @@ Partial Public Class Form1
                 Dim fs As New System.IO.FileStream(path, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim br As New System.IO.BinaryReader(fs)
                 acc.data = br.ReadBytes(CType(fs.Length, Integer))
+                br.Close()
 
-                qry = "insert into imgtable values('" & ListBox1.SelectedItem & "','" & t6name.Text & "',@img)"
-                acc.imag(qry)
+                qry = "insert into imgtable values(@p0,@p1,@img)"
+                acc.imag(qry, ListBox1.SelectedItem, t6name.Text)
                 acc.con.Close()
             End If
         ElseIf action = "d" Then
@@ -115,6 +116,7 @@ Partial Public Class Form1
 
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
         CMD.GETCOM("Select * from personal_detail where empid='" & ListBox2.SelectedItem & "'")
+        If CMD.datatab.Rows.Count = 0 Then Exit Sub
 
         t8name.Text = Trim(CMD.datatab.Rows(0).Item("name").ToString)
         t8dept.Text = Trim(CMD.datatab.Rows(0).Item("dept").ToString)
@@ -178,6 +180,7 @@ ll1:    TextBox6.Text = 0
 
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
         CMD.GETCOM("Select * from personal_detail where empid='" & ComboBox2.SelectedItem & "'")
+        If CMD.datatab.Rows.Count = 0 Then Exit Sub
 
         t10nam.Text = Trim(CMD.datatab.Rows(0).Item("name").ToString)
         t10dept.Text = Trim(CMD.datatab.Rows(0).Item("dept").ToString)
@@ -241,7 +244,7 @@ p1:
 
                     MsgBox("Field should not be empty", MsgBoxStyle.Information, "Message")
                 Else
-                    CMD.GETCOM("insert into EMP_APPRAISAL values('" & ComboBox2.Text & "','" & t10nam.Text & "','" & t10des.Text & "','" & t10dept.Text & "','" & app.Text & "')")
+                    CMD.GETCOM("insert into EMP_APPRAISAL values(@p0,@p1,@p2,@p3,@p4)", ComboBox2.Text, t10nam.Text, t10des.Text, t10dept.Text, app.Text)
                 End If
             End If
         Catch ex As Exception
@@ -258,6 +261,7 @@ p1:
 
     Private Sub ListBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox4.SelectedIndexChanged
         CMD.GETCOM("select * from EMP_APPRAISAL where empid='" & ListBox4.SelectedItem & "'")
+        If CMD.datatab.Rows.Count = 0 Then Exit Sub
         t11name.Text = Trim(CMD.datatab.Rows(0).Item("name").ToString)
         Label95.Text = t11name.Text
         t11des.Text = Trim(CMD.datatab.Rows(0).Item("DESIGNATION").ToString)
@@ -277,7 +281,7 @@ p1:
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        CMD.GETCOM("update EMP_APPRAISAL set APPREREPORT='" & t11app.Text & "' where empid='" & ListBox4.SelectedItem & "'")
+        CMD.GETCOM("update EMP_APPRAISAL set APPREREPORT=@p0 where empid=@p1", t11app.Text, ListBox4.SelectedItem)
         Label69.Visible = False
         Label70.Visible = False
         Label71.Visible = False
@@ -330,13 +334,15 @@ p1:
             CMD.GETCOM("select * from password")
             ROWNO = CMD.datatab.Rows.Count - 1
             Dim UNAME, PWORD As String
-            UNAME = Trim(CMD.datatab.Rows(ROWINDEX).Item("username").ToString)
-            PWORD = Trim(CMD.datatab.Rows(ROWINDEX).Item("password").ToString)
-            If TextBox1.Text = UNAME And TextBox2.Text = PWORD Then
-                FLAG = True
-                GroupBox10.Visible = False
-                TabControl1.Visible = True
-            End If
+            For ROWINDEX = 0 To ROWNO
+                UNAME = Trim(CMD.datatab.Rows(ROWINDEX).Item("username").ToString)
+                PWORD = Trim(CMD.datatab.Rows(ROWINDEX).Item("password").ToString)
+                If TextBox1.Text = UNAME And TextBox2.Text = PWORD Then
+                    FLAG = True
+                    GroupBox10.Visible = False
+                    TabControl1.Visible = True
+                End If
+            Next
             If FLAG = False Then
                 MsgBox("invalid user name or password")
                 TextBox1.Text = "Username Name"
@@ -408,9 +414,8 @@ p1:
                     MsgBox("Field should not be empty", MsgBoxStyle.Information, "Message")
                 Else
                     query = "insert into EMP_ATTENDANC(EMPID,NAME,DAT,ATTENDANC,OVERTIME) " & _
-                    "values('" & ListBox2.Text & "','" & t8name.Text & "',to_date('" & _
-                    DateTimePicker5.Value & "','mm,dd,yy'),'" & status.Text.ToUpper & "'," & Val(TextBox6.Text) & ")"
-                    CMD.GETCOM(query)
+                    "values(@p0,@p1,@p2,@p3,@p4)"
+                    CMD.GETCOM(query, ListBox2.Text, t8name.Text, DateTimePicker5.Value, status.Text.ToUpper, Val(TextBox6.Text))
 
                 End If
             End If

@@ -17,8 +17,9 @@ Partial Public Class Form1
 
         CMD.GETCOM("SELECT * FROM PERSONAL_DETAIL WHERE EMPID ='" & SqlEscape(ListBox5.SelectedItem) & "'")
 
-        ' Rows.Item(0) needs the EMPID to match a row. This runs outside the Try, so no row raises
-        ' an unhandled error.
+        ' Rows.Item(0) needs the EMPID to match a row; with none, as when the list is cleared, there
+        ' is nothing to show.
+        If datatab.Rows.Count = 0 Then Exit Sub
         TextBox3.Text = Trim(datatab.Rows.Item(0)("name").ToString)
         lpname.Text = TextBox3.Text
 
@@ -79,9 +80,11 @@ Partial Public Class Form1
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         ' The values follow the emp_sal column order: id, name, salary, allowance, deduction,
         ' department, post, month. Numbers go in unquoted through Val, so text that is not a
-        ' number is stored as 0.
-        CMD.GETCOM("insert into emp_sal values('" & SqlEscape(ListBox5.SelectedItem) & "','" & SqlEscape(TextBox3.Text) & "'," & Val(TextBox4.Text) & "," & Val(TextBox11.Text) & "," & Val(TextBox5.Text) & ",'" & SqlEscape(TextBox9.Text) & "','" & SqlEscape(TextBox8.Text) & "','" & SqlEscape(ComboBox7.SelectedItem) & "')")
+        ' number is stored as 0. Once paid, the ID and month are shown as paid.
         Try
+            CMD.GETCOM("insert into emp_sal values('" & SqlEscape(ListBox5.SelectedItem) & "','" & SqlEscape(TextBox3.Text) & "'," & Val(TextBox4.Text) & "," & Val(TextBox11.Text) & "," & Val(TextBox5.Text) & ",'" & SqlEscape(TextBox9.Text) & "','" & SqlEscape(TextBox8.Text) & "','" & SqlEscape(ComboBox7.SelectedItem) & "')")
+            Label86.Visible = True
+            Button17.Enabled = False
 
             ' The ComboBox14 list is rebuilt for the month chosen in ComboBox15, which need not be
             ' the month just saved.
@@ -229,7 +232,7 @@ Partial Public Class Form1
         ' Val of an empty age gives 0, so a birth date that was never set also fails this check.
         If Val(ag.Text) < 18 Then
             MsgBox("Age should be minimum 18 yrs")
-            dob.Focus()
+            e.Cancel = True
         End If
     End Sub
 
@@ -252,14 +255,15 @@ Partial Public Class Form1
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         Try
-            ' DateTimePicker4.Text is passed as shown in the picker, so its display format must
-            ' fit the 'mm,dd,yy' mask. Every failure, not only a duplicate key, reaches the
-            ' duplicate message.
-            CMD.GETCOM("insert into EMP_VACANCIES values('" & SqlEscape(ComboBox4.SelectedItem) & "'," & Val(TextBox15.Text) & ",'" & SqlEscape(ComboBox3.SelectedItem) & "',to_date('" & DateTimePicker4.Text & "','mm,dd,yy'))")
+            ' The deadline is written in the 'mm,dd,yy' form of the mask, whatever the culture. Only a
+            ' duplicate key reaches the duplicate message.
+            CMD.GETCOM("insert into EMP_VACANCIES values('" & SqlEscape(ComboBox4.SelectedItem) & "'," & Val(TextBox15.Text) & ",'" & SqlEscape(ComboBox3.SelectedItem) & "',to_date('" & Format(DateTimePicker4.Value, "MM,dd,yy") & "','mm,dd,yy'))")
 
 
-        Catch ex As Exception
+        Catch ex As Npgsql.PostgresException When ex.SqlState = "23505"
             MsgBox("Not doplicate value allowed ....")
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -23,7 +23,7 @@ Partial Public Class Form1
         Try
             If IsNumeric(mo.Text) = False Then
                 MsgBox("invalid entry")
-                mo.Focus()
+                e.Cancel = True
             End If
         Catch ex As Exception
 
@@ -31,7 +31,7 @@ Partial Public Class Form1
         ' Ten characters is only a minimum; longer text passes.
         If Len(mo.Text) < 10 Then
             MsgBox("mobile number must be of 10 character")
-            mo.Focus()
+            e.Cancel = True
         End If
     End Sub
 
@@ -42,14 +42,14 @@ Partial Public Class Form1
         Try
             If IsNumeric(t6tel.Text) = False Then
                 MsgBox("invalid entry")
-                t6tel.Focus()
+                e.Cancel = True
             End If
         Catch ex As Exception
 
         End Try
         If Len(t6tel.Text) < 7 Then
             MsgBox("telephone number must be of 7 character")
-            t6tel.Focus()
+            e.Cancel = True
         End If
     End Sub
     ''' <summary>
@@ -59,7 +59,7 @@ Partial Public Class Form1
         Try
             If IsNumeric(t6sal.Text) = False Then
                 MsgBox("invalid entry")
-                t6sal.Focus()
+                e.Cancel = True
             End If
         Catch ex As Exception
 
@@ -92,7 +92,7 @@ Partial Public Class Form1
             Try
                 If IsNumeric(TEL.Text) = False Then
                     MsgBox("invalid entry")
-                    TEL.Focus()
+                    e.Cancel = True
                 End If
             Catch ex As Exception
 
@@ -100,7 +100,7 @@ Partial Public Class Form1
             Try
                 If Len(TEL.Text) < 7 Then
                     MsgBox("Telephone no. must not less then 7 digit")
-                    TEL.Focus()
+                    e.Cancel = True
                 End If
             Catch ex As Exception
 
@@ -117,7 +117,7 @@ Partial Public Class Form1
             Try
                 If IsNumeric(MOB.Text) = False Then
                     MsgBox("invalid entry")
-                    MOB.Focus()
+                    e.Cancel = True
                 End If
             Catch ex As Exception
 
@@ -125,7 +125,7 @@ Partial Public Class Form1
             Try
                 If Len(MOB.Text) < 10 Then
                     MsgBox("Mobile no. must not less then 10 digit")
-                    MOB.Focus()
+                    e.Cancel = True
                 End If
             Catch ex As Exception
 
@@ -225,13 +225,15 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         Try
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             path = OpenFileDialog1.FileName
-            ' Image.FromFile keeps the source file open while the image is in use.
+            ' Image.FromFile keeps the source file open while the image is in use, so the image it
+            ' replaces is released.
+            Dim old = PictureBox1.Image
             PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
-            ' The copy goes to ii.jpg in the current working directory and does not overwrite. If
-            ' that file already exists, Copy throws and the Catch shows the message.
-            File.Copy(path, "ii.jpg")
+            If old IsNot Nothing Then old.Dispose()
+            ' The copy goes to ii.jpg in the current working directory, over the one before.
+            File.Copy(path, "ii.jpg", True)
 
 
         Catch ex As Exception
@@ -245,13 +247,19 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Unlike PictureBox1 there is no copy here. edit is set only after the image has loaded, so a
-    ''' load that throws leaves it unchanged.
+    ''' load that fails, shown as a message, leaves it unchanged.
     ''' </summary>
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
-        OpenFileDialog1.ShowDialog()
-        path = OpenFileDialog1.FileName
-        PictureBox2.Image = Image.FromFile(OpenFileDialog1.FileName)
-        edit = True
+        Try
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+            path = OpenFileDialog1.FileName
+            Dim old = PictureBox2.Image
+            PictureBox2.Image = Image.FromFile(OpenFileDialog1.FileName)
+            If old IsNot Nothing Then old.Dispose()
+            edit = True
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
 
     End Sub
 
@@ -297,7 +305,7 @@ Partial Public Class Form1
             report.SetParameterValue(0, ComboBox13.SelectedItem)
             CrystalReportViewer6.ReportSource = report
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -351,6 +359,7 @@ Partial Public Class Form1
                 ' The statement has no WHERE clause, so every row of the PASSWORD table gets the
                 ' new value.
                 CMD.GETCOM("update PASSWORD set PASSWORD = '" & Replace(TextBox13.Text, "'", "''") & "'")
+                pas = TextBox13.Text
                 MsgBox("Successfuly changed")
                 TextBox12.Clear()
                 TextBox13.Clear()

@@ -33,8 +33,8 @@ Public Class accessconnection
         database.del(sql)
     End Sub
 
-    Public Sub imag(ByVal sql As String)
-        database.imag(sql)
+    Public Sub imag(ByVal sql As String, ByVal ParamArray values() As Object)
+        database.imag(sql, values)
     End Sub
 
     Public Sub imagread(ByVal sql As String)

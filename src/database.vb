@@ -1,5 +1,6 @@
 Imports System.IO
 Imports Npgsql
+Imports NpgsqlTypes
 
 ''' <summary>
 ''' The program's shared state and its database operations. PostgreSQL stands in both for the
@@ -29,14 +30,31 @@ Module database
     End Sub
 
     ''' <summary>
-    ''' Runs any statement: a select fills datatab, the rest just run. Errors reach the caller.
+    ''' Runs any statement: a select fills datatab, the rest just run. The values, if any, are the
+    ''' statement's parameters @p0, @p1, ... in order. Errors reach the caller.
     ''' </summary>
-    Public Sub GETCOM(ByVal sql As String)
+    Public Sub GETCOM(ByVal sql As String, ByVal ParamArray values() As Object)
         GETCON()
         datatab = New DataTable
         Using adapter As New NpgsqlDataAdapter(sql, cn)
+            AddValues(adapter.SelectCommand, values)
             adapter.Fill(datatab)
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' Adds the values as the parameters @p0, @p1, ... Text goes untyped, so that PostgreSQL reads it
+    ''' as the column's type, as it read the text the statements were once built from; Nothing goes
+    ''' as empty text, as it did there.
+    ''' </summary>
+    Sub AddValues(ByVal command As NpgsqlCommand, ByVal values() As Object)
+        For i = 0 To values.Length - 1
+            If values(i) Is Nothing OrElse TypeOf values(i) Is String Then
+                command.Parameters.Add(New NpgsqlParameter("p" & i, NpgsqlDbType.Unknown) With {.Value = CStr(values(i)) & ""})
+            Else
+                command.Parameters.AddWithValue("p" & i, values(i))
+            End If
+        Next
     End Sub
 
     ''' <summary>
@@ -54,11 +72,12 @@ Module database
     End Sub
 
     ''' <summary>
-    ''' Runs the given insert, whose @img parameter takes data.
+    ''' Runs the given insert, whose @img parameter takes data and @p0, @p1, ... the values.
     ''' </summary>
-    Public Sub imag(ByVal sql As String)
+    Public Sub imag(ByVal sql As String, ByVal ParamArray values() As Object)
         Using command As New NpgsqlCommand(sql, con)
             command.Parameters.AddWithValue("img", data)
+            AddValues(command, values)
             command.ExecuteNonQuery()
         End Using
     End Sub
