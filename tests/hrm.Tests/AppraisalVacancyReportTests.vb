@@ -8,13 +8,13 @@ Public Class AppraisalVacancyReportTests
         Open(form.TabPage4, form.TabPage10)
         form.ComboBox2.SelectedItem = "JOCO"
         Assert.Equal({"JOHN", "COMPUTER", "MANAGER"}, {form.t10nam.Text, form.t10dept.Text, form.t10des.Text})
-        form.app.Text = "Works well"
+        form.app.Text = "Isn't late"
         Assert.Equal("90", form.Label49.Text)
         Assert.Equal(10, form.ProgressBar1.Value)
         form.app.Text = New String("x"c, 101)
-        Assert.Equal("Works well", form.app.Text)
+        Assert.Equal("Isn't late", form.app.Text)
         form.Button9.PerformClick()
-        Assert.Equal("Works well", Query("SELECT APPREREPORT FROM EMP_APPRAISAL WHERE EMPID = 'JOCO'").Rows(0)(0))
+        Assert.Equal("Isn't late", Query("SELECT APPREREPORT FROM EMP_APPRAISAL WHERE EMPID = 'JOCO'").Rows(0)(0))
         Assert.Contains("JOCO", form.ListBox4.Items.Cast(Of String)())
         form.Button7.PerformClick()
         Assert.Equal({"", "Good"}, {form.t10nam.Text, form.app.Text})
@@ -37,11 +37,11 @@ Public Class AppraisalVacancyReportTests
         Open(form.TabPage4, form.TabPage11)
         form.ListBox4.SelectedItem = "JOCO"
         Assert.Equal({"JOHN", "Punctual", "COMPUTER"}, {form.t11name.Text, form.t11app.Text, form.t11dept.Text})
-        form.t11app.Text = "Punctual and kind"
+        form.t11app.Text = "Punctual, isn't late"
         Assert.True(form.Label70.Visible)
-        Assert.Equal("83", form.Label70.Text)
+        Assert.Equal("80", form.Label70.Text)
         form.Button1.PerformClick()
-        Assert.Equal("Punctual and kind", Query("SELECT APPREREPORT FROM EMP_APPRAISAL WHERE EMPID = 'JOCO'").Rows(0)(0))
+        Assert.Equal("Punctual, isn't late", Query("SELECT APPREREPORT FROM EMP_APPRAISAL WHERE EMPID = 'JOCO'").Rows(0)(0))
     End Sub
 
     <Fact>

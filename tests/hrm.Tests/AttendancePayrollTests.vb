@@ -73,6 +73,11 @@ Public Class AttendancePayrollTests
         Dim row = Query("SELECT * FROM EMP_SAL WHERE EMPID = 'JOCO'").Rows.Cast(Of DataRow)().Single()
         Assert.Equal({5000D, 500D, 300D}, {row("BASIC"), row("DA"), row("PF")})
         Assert.Equal("Jan", row("MOTH"))
+        Assert.True(form.Label86.Visible)
+        Assert.False(form.Button17.Enabled)
+        form.Button17.Enabled = True
+        form.Button17.PerformClick()
+        Assert.Contains("duplicate key", messages.Single())
     End Sub
 
     <Fact>

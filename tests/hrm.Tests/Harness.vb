@@ -86,12 +86,21 @@ Public MustInherit Class Harness
 
     ''' <summary>
     ''' Clicks a control that has no PerformClick, such as a picture box; a file dialog that this
-    ''' opens is answered with photo, as a user types its path.
+    ''' opens is answered with file, or else photo, as a user types its path.
     ''' </summary>
-    Protected Sub Click(ByVal control As Control)
-        form.OpenFileDialog1.FileName = photo
+    Protected Sub Click(ByVal control As Control, Optional ByVal file As String = Nothing)
+        form.OpenFileDialog1.FileName = If(file, photo)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
+
+    ''' <summary>
+    ''' Whether the control's field check lets the focus leave it, as when a user tabs away.
+    ''' </summary>
+    Protected Function Leaves(ByVal control As Control) As Boolean
+        Dim e As New System.ComponentModel.CancelEventArgs
+        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
+        Return Not e.Cancel
+    End Function
 
     Protected Sub Execute(ByVal sql As String, Optional ByVal img As Byte() = Nothing)
         Using connection As New NpgsqlConnection(TestDatabase), command As New NpgsqlCommand(sql, connection)

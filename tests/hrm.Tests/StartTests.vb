@@ -33,6 +33,12 @@ Public Class StartTests
         form.Button8.PerformClick()
         Assert.False(form.GroupBox10.Visible)
         Assert.True(form.TabControl1.Visible)
+        Execute("INSERT INTO PASSWORD VALUES ('clerk', 'clerk')")
+        Reload()
+        form.TextBox1.Text = "clerk"
+        form.TextBox2.Text = "clerk"
+        form.Button8.PerformClick()
+        Assert.True(form.TabControl1.Visible)
     End Sub
 
     <Fact>
