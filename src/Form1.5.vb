@@ -133,6 +133,14 @@ Partial Public Class Form1
 
         End If
     End Sub
+
+    ''' <summary>
+    ''' A check that refuses a box keeps the focus there, but not the program open: Mono checks every
+    ''' box, filled or not, when the form closes.
+    ''' </summary>
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        e.Cancel = False
+    End Sub
 #End Region
 
     Private Sub TabPage5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage5.Click

@@ -49,6 +49,13 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub ClosingTheWindowEndsTheProgramThoughBoxesAreEmpty()
+        Open(form.TabPage1, form.TabPage5)
+        form.Close()
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub AnErrorThatNothingCatchesIsShownAndTheProgramGoesOn()
         ' A day outside the picker's range, as Mono's calendar lets a user click, while the program runs as it starts.
         Dim joining = form.DateTimePicker2.Value
