@@ -3,6 +3,8 @@
 # time), then builds and starts the program under Mono. "./run.sh test" runs the tests instead.
 set -euo pipefail
 cd "$(dirname "$0")"
+# A server that was ended without its own stop leaves its socket's lock file, which keeps it from starting again.
+service postgresql status >/dev/null || rm -f /var/run/postgresql/.s.PGSQL.*.lock
 service postgresql start >/dev/null
 sql() { runuser -u postgres -- psql -qtAc "$1"; }
 [ "$(sql "SELECT 1 FROM pg_roles WHERE rolname = 'hrm'")" = 1 ] || sql "CREATE ROLE hrm LOGIN PASSWORD 'hrm'"
