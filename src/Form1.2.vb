@@ -4,22 +4,6 @@ Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
-    Friend WithEvents Label99 As System.Windows.Forms.Label
-    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
-    Friend WithEvents Label100 As System.Windows.Forms.Label
-    Friend WithEvents Label101 As System.Windows.Forms.Label
-    Friend WithEvents Label102 As System.Windows.Forms.Label
-    Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox13 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox12 As System.Windows.Forms.TextBox
-    Friend WithEvents Button4 As System.Windows.Forms.Button
-    Friend WithEvents Label39 As System.Windows.Forms.Label
-    Friend WithEvents Label103 As System.Windows.Forms.Label
-    Friend WithEvents Label82 As System.Windows.Forms.Label
-    Friend WithEvents Label52 As System.Windows.Forms.Label
-    Friend WithEvents Label104 As System.Windows.Forms.Label
-
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         WebBrowser1.Navigate("" + Application.StartupPath() + "\web\main.htm")

@@ -6,14 +6,6 @@ Partial Public Class Form1
 
     Dim pas As String
 
-    Friend WithEvents TEL As System.Windows.Forms.TextBox
-    Friend WithEvents MOB As System.Windows.Forms.TextBox
-    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    Friend WithEvents t6sal As System.Windows.Forms.TextBox
-    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
-    Friend WithEvents t6tel As System.Windows.Forms.TextBox
-    Friend WithEvents mo As System.Windows.Forms.TextBox
-
 #Region "employee"
     ''' <summary>
     ''' Runs when focus leaves the mobile box. The numeric check and the length check are separate,
