@@ -124,7 +124,6 @@ Partial Public Class Form1
 
         CMD.GETCOM("select * from emp_ATTENDANC")
 
-        Dim C As Integer = CMD.datatab.Rows.Count
         Dim i As Integer
         Dim STATUS1 As String
         For i = 0 To CMD.datatab.Rows.Count - 1
@@ -224,7 +223,7 @@ p1:
 
         inp = Len(app.Text)
 
-        If inp <= 100 Then
+        If inp <= max Then
             Label49.Text = max - inp
             a = app.Text
             ProgressBar1.Value = inp
@@ -293,7 +292,7 @@ p1:
         Label70.Visible = True
         Label71.Visible = True
         inp = Len(t11app.Text)
-        If inp <= 100 Then
+        If inp <= max Then
             Label70.Text = max - inp
             a = t11app.Text
             ProgressBar2.Value = inp

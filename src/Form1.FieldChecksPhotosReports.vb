@@ -317,9 +317,7 @@ Partial Public Class Form1
         ComboBox14.Visible = True
         ComboBox14.Focus()
         Try
-            ' Doubling each single quote keeps a quote in the month text inside the SQL string
-            ' literal. For example, O'x becomes O''x.
-            CMD.GETCOM("SELECT * FROM emp_sal where MOTH='" & Replace(CStr(ComboBox15.SelectedItem), "'", "''") & "'")
+            CMD.GETCOM("SELECT * FROM emp_sal where MOTH='" & SqlEscape(ComboBox15.SelectedItem) & "'")
             ' The list is cleared only after the query returns, so a failing query keeps the
             ' previous ids.
             ComboBox14.Items.Clear()
@@ -358,7 +356,7 @@ Partial Public Class Form1
             If TextBox13.Text = TextBox14.Text Then
                 ' The statement has no WHERE clause, so every row of the PASSWORD table gets the
                 ' new value.
-                CMD.GETCOM("update PASSWORD set PASSWORD = '" & Replace(TextBox13.Text, "'", "''") & "'")
+                CMD.GETCOM("update PASSWORD set PASSWORD = '" & SqlEscape(TextBox13.Text) & "'")
                 pas = TextBox13.Text
                 MsgBox("Successfuly changed")
                 TextBox12.Clear()

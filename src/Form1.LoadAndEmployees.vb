@@ -6,9 +6,9 @@ Partial Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        WebBrowser1.Navigate("" + Application.StartupPath() + "\web\main.htm")
+        WebBrowser1.Navigate(Application.StartupPath() + "\web\main.htm")
 
-        WebBrowser2.Navigate("" + Application.StartupPath() + "\web\AB.html")
+        WebBrowser2.Navigate(Application.StartupPath() + "\web\AB.html")
         TabControl1.Visible = False
 
         Timer1.Enabled = True
@@ -155,7 +155,6 @@ Partial Public Class Form1
     End Sub
     Private Sub IDGENERATE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IDGENERATE.Click
 
-        Dim dtr As DataRow = datatab.NewRow
         GETCOM("select * from personal_detail")
         Dim f As Boolean
         If NAM.Text = "" Or FNAME.Text = "" Or ADDE.Text = "" Or MAD.Text = "" Or AGE.Text = "" Or TEL.Text = "" Or MOB.Text = "" Or ComboBox1.SelectedItem = "SELECT ONE" Or ComboBox5.SelectedItem = "SELECT ONE" Then
@@ -166,12 +165,12 @@ Partial Public Class Form1
                 Dim str(datatab.Rows.Count) As String
                 If Not c.StartsWith((NAM.Text(0) & NAM.Text(1) & ComboBox1.SelectedItem(0) & ComboBox1.SelectedItem(1)).ToUpper) Then
 
-                    c = (NAM.Text(0) & NAM.Text(1) & ComboBox1.SelectedItem(0) & ComboBox1.SelectedItem(1)).ToString
+                    c = (NAM.Text(0) & NAM.Text(1) & ComboBox1.SelectedItem(0) & ComboBox1.SelectedItem(1))
                     c = c.ToUpper
                     ui = 0
                 End If
 
-                cc = (NAM.Text(0) & NAM.Text(1) & ComboBox1.SelectedItem(0) & ComboBox1.SelectedItem(1)).ToString
+                cc = (NAM.Text(0) & NAM.Text(1) & ComboBox1.SelectedItem(0) & ComboBox1.SelectedItem(1))
                 cc = cc.ToUpper
                 For i = 0 To datatab.Rows.Count - 1
 
@@ -200,7 +199,7 @@ Partial Public Class Form1
                         f = True
                     End If
                 Loop
-                UID.Text = c.ToString()
+                UID.Text = c
             Catch ex As Exception
 
                 MsgBox(ex.Message, MsgBoxStyle.Information, "hrms")

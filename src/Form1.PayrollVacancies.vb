@@ -36,7 +36,6 @@ Partial Public Class Form1
         Try
             CMD.GETCOM("select * from emp_sal")
             Dim i As Integer
-            Dim t = datatab.Rows.Count
             For i = 0 To datatab.Rows.Count - 1
                 ' Every row is tested in turn and each non-matching row re-enables saving, so only
                 ' a match, which exits the loop, leaves Button17 disabled. An empty emp_sal leaves
@@ -106,7 +105,6 @@ Partial Public Class Form1
         
         CMD.GETCOM("select * from emp_ATTENDANC")
         Dim i As Integer
-        Dim t = datatab.Rows.Count
 
         For i = 0 To datatab.Rows.Count - 1
             If ListBox2.SelectedItem = Trim(datatab.Rows.Item(i)("empid").ToString) And _
@@ -159,7 +157,6 @@ Partial Public Class Form1
         Try
             CMD.GETCOM("select * from emp_sal")
             Dim i As Integer
-            Dim t = datatab.Rows.Count
 
             For i = 0 To datatab.Rows.Count - 1
                 ' This is the same already-saved check as in the employee selection, but errors

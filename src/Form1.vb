@@ -12,7 +12,7 @@ Partial Public Class Form1
     ''' Resolved from the executable's folder, so the logo must sit in an IMAGE subfolder beside the
     ''' program whatever the working directory.
     ''' </summary>
-    Dim path As String = "" + Application.StartupPath + "\IMAGE\" + "" + "hrm_logo1.JPG"
+    Dim path As String = Application.StartupPath + "\IMAGE\hrm_logo1.JPG"
     Dim ROWNO As Integer = 0
     Public ui As Integer = 0
     Dim c As String = ""
