@@ -30,13 +30,13 @@ Partial Public Class Form1
             ltel.Visible = False
 
             Button3.Enabled = False
-            If edit = True Then
-                acc.connecte()
+            If photoPicked = True Then
+                acc.connect()
                 qry = "delete from imgtable where id='" & ListBox1.SelectedItem & "'"
                 acc.del(qry)
                 acc.con.Close()
 
-                acc.connecte()
+                acc.connect()
                 MsgBox(path)
                 Dim fs As New System.IO.FileStream(path, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim br As New System.IO.BinaryReader(fs)
@@ -49,7 +49,7 @@ Partial Public Class Form1
             End If
         ElseIf action = "d" Then
             CMD.GETCOM("delete from personal_detail where empid='" & ListBox1.SelectedItem & "'")
-            acc.connecte()
+            acc.connect()
             qry = "delete from imgtable where id='" & ListBox1.SelectedItem & "'"
             acc.del(qry)
             acc.con.Close()
@@ -141,7 +141,7 @@ Partial Public Class Form1
             End If
         Next
 ll1:    TextBox6.Text = 0
-        acc.connecte()
+        acc.connect()
         qry = "select * from imgtable where id='" & ListBox2.SelectedItem & "'"
         acc.imagread(qry)
         PictureBox4.Image = acc.img
@@ -156,19 +156,19 @@ ll1:    TextBox6.Text = 0
 
             T9NAME.Text = Trim(CMD.datatab.Rows(0).Item("name").ToString)
 
-            Dim maior As String
-            maior = "select count(*) status from emp_attendanc " & _
+            Dim presentSql As String
+            presentSql = "select count(*) status from emp_attendanc " & _
                     " where to_char(dat,'mon')='" & T9MONTH.SelectedItem & "' and empid='" & ListBox3.SelectedItem & "'" & _
                     " and ATTENDANC='P'"
-            CMD.GETCOM(maior)
+            CMD.GETCOM(presentSql)
             Label44.Text = Trim(CMD.datatab.Rows(0).Item("status").ToString)
 
 
-            Dim minor As String
-            minor = "select count(*) status from emp_attendanc " & _
+            Dim absentSql As String
+            absentSql = "select count(*) status from emp_attendanc " & _
                     " where to_char(dat,'mon')='" & T9MONTH.SelectedItem & "' and empid='" & ListBox3.SelectedItem & "'" & _
                     " and ATTENDANC='A'"
-            CMD.GETCOM(minor)
+            CMD.GETCOM(absentSql)
             Label88.Text = Trim(CMD.datatab.Rows(0).Item("status").ToString)
 
 
@@ -201,7 +201,7 @@ ll1:    TextBox6.Text = 0
             End If
         Next
 p1:
-        acc.connecte()
+        acc.connect()
         qry = "select * from imgtable where id='" & ComboBox2.SelectedItem & "'"
         acc.imagread(qry)
         PictureBox6.Image = acc.img
@@ -219,17 +219,17 @@ p1:
     End Sub
 
     Private Sub app_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles app.TextChanged
-        Dim inp As Integer
+        Dim length As Integer
 
-        inp = Len(app.Text)
+        length = Len(app.Text)
 
-        If inp <= max Then
-            Label49.Text = max - inp
-            a = app.Text
-            ProgressBar1.Value = inp
+        If length <= max Then
+            Label49.Text = max - length
+            acceptedText = app.Text
+            ProgressBar1.Value = length
         Else
-            app.Text = a
-            inp = 101
+            app.Text = acceptedText
+            length = 101
 
         End If
     End Sub
@@ -272,7 +272,7 @@ p1:
         Label70.Visible = False
         Label71.Visible = False
 
-        acc.connecte()
+        acc.connect()
         qry = "select * from imgtable where id='" & ListBox4.SelectedItem & "'"
         acc.imagread(qry)
         PictureBox5.Image = acc.img
@@ -287,18 +287,18 @@ p1:
     End Sub
 
     Private Sub t11app_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles t11app.TextChanged
-        Dim inp As Integer
+        Dim length As Integer
         Label69.Visible = True
         Label70.Visible = True
         Label71.Visible = True
-        inp = Len(t11app.Text)
-        If inp <= max Then
-            Label70.Text = max - inp
-            a = t11app.Text
-            ProgressBar2.Value = inp
+        length = Len(t11app.Text)
+        If length <= max Then
+            Label70.Text = max - length
+            acceptedText = t11app.Text
+            ProgressBar2.Value = length
         Else
-            t11app.Text = a
-            inp = 101
+            t11app.Text = acceptedText
+            length = 101
         End If
     End Sub
 
@@ -310,7 +310,7 @@ p1:
     Private Sub ADDNEW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADDNEW.Click
         ADNEW = True
         UID.Clear()
-        c = ""
+        newId = ""
         NAM.Clear()
         FNAME.Clear()
         ADDE.Clear()

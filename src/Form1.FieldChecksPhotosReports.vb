@@ -4,7 +4,7 @@ Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Dim pas As String
+    Dim password As String
 
 #Region "employee"
     ''' <summary>
@@ -65,18 +65,12 @@ Partial Public Class Form1
 
 
     End Sub
-#Region "employees"
-
-
-
-#End Region
-
-#Region "clients"
+#Region "new employee"
 
 
     ''' <summary>
-    ''' Client telephone check with the same 7-character minimum as t6tel. It runs only while ADNEW
-    ''' is False.
+    ''' New employee's telephone check with the same 7-character minimum as t6tel. It runs only
+    ''' while ADNEW is False.
     ''' </summary>
     Private Sub TEL_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TEL.Validating
         If ADNEW = False Then
@@ -102,7 +96,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Client mobile check with a 10-character minimum, also skipped while ADNEW is True.
+    ''' New employee's mobile check with a 10-character minimum, also skipped while ADNEW is True.
     ''' </summary>
     Private Sub MOB_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MOB.Validating
         If ADNEW = False Then
@@ -256,7 +250,7 @@ Partial Public Class Form1
             Dim old = PictureBox2.Image
             PictureBox2.Image = Image.FromFile(OpenFileDialog1.FileName)
             If old IsNot Nothing Then old.Dispose()
-            edit = True
+            photoPicked = True
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -348,16 +342,16 @@ Partial Public Class Form1
 #End Region
 
     ''' <summary>
-    ''' The update runs only when the old password equals pas and both new entries match. On either
+    ''' The update runs only when the old password equals password and both new entries match. On either
     ''' failure the fields keep what was typed.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        If TextBox12.Text = pas Then
+        If TextBox12.Text = password Then
             If TextBox13.Text = TextBox14.Text Then
                 ' The statement has no WHERE clause, so every row of the PASSWORD table gets the
                 ' new value.
                 CMD.GETCOM("update PASSWORD set PASSWORD = '" & SqlEscape(TextBox13.Text) & "'")
-                pas = TextBox13.Text
+                password = TextBox13.Text
                 MsgBox("Successfuly changed")
                 TextBox12.Clear()
                 TextBox13.Clear()

@@ -69,14 +69,14 @@ Partial Public Class Form1
             ComboBox10.Items.Add(Trim(datatab.Rows(i).Item("month").ToString))
         Next
         GETCOM("select * from PASSWORD")
-        Me.pas = Trim(datatab.Rows(0).Item("PASSWORD").ToString)
+        Me.password = Trim(datatab.Rows(0).Item("PASSWORD").ToString)
 
 
     End Sub
 
     Private Sub ADD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADD.Click
 
-        Dim qyr As String
+        Dim query As String
 
         Try
 
@@ -86,10 +86,10 @@ Partial Public Class Form1
 
                     MsgBox("Field should not be empty", vbInformation, "Message")
                 Else
-                    qyr = "insert into PERSONAL_DETAIL values(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12)"
-                    GETCOM(qyr, UID.Text, NAM.Text.ToUpper, FNAME.Text.ToUpper, ADDE.Text.ToUpper, MAD.Text.ToUpper, AGE.Text, TEL.Text, MOB.Text, DateTimePicker1.Value, DateTimePicker2.Value, ComboBox1.SelectedItem.ToUpper, ComboBox5.SelectedItem.ToUpper(), SAL.Text)
+                    query = "insert into PERSONAL_DETAIL values(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12)"
+                    GETCOM(query, UID.Text, NAM.Text.ToUpper, FNAME.Text.ToUpper, ADDE.Text.ToUpper, MAD.Text.ToUpper, AGE.Text, TEL.Text, MOB.Text, DateTimePicker1.Value, DateTimePicker2.Value, ComboBox1.SelectedItem.ToUpper, ComboBox5.SelectedItem.ToUpper(), SAL.Text)
                     timeadd.Enabled = True
-                    connecte()
+                    connect()
                     Dim mystream As New FileStream(path, FileMode.Open, FileAccess.Read)
                     Dim br As New BinaryReader(mystream)
                     data = br.ReadBytes(mystream.Length)
@@ -163,15 +163,15 @@ Partial Public Class Form1
             Try
                 f = False
                 Dim str(datatab.Rows.Count) As String
-                If Not c.StartsWith((NAM.Text(0) & NAM.Text(1) & ComboBox1.SelectedItem(0) & ComboBox1.SelectedItem(1)).ToUpper) Then
+                If Not newId.StartsWith((NAM.Text(0) & NAM.Text(1) & ComboBox1.SelectedItem(0) & ComboBox1.SelectedItem(1)).ToUpper) Then
 
-                    c = (NAM.Text(0) & NAM.Text(1) & ComboBox1.SelectedItem(0) & ComboBox1.SelectedItem(1))
-                    c = c.ToUpper
-                    ui = 0
+                    newId = (NAM.Text(0) & NAM.Text(1) & ComboBox1.SelectedItem(0) & ComboBox1.SelectedItem(1))
+                    newId = newId.ToUpper
+                    idNumber = 0
                 End If
 
-                cc = (NAM.Text(0) & NAM.Text(1) & ComboBox1.SelectedItem(0) & ComboBox1.SelectedItem(1))
-                cc = cc.ToUpper
+                idPrefix = (NAM.Text(0) & NAM.Text(1) & ComboBox1.SelectedItem(0) & ComboBox1.SelectedItem(1))
+                idPrefix = idPrefix.ToUpper
                 For i = 0 To datatab.Rows.Count - 1
 
 
@@ -182,16 +182,16 @@ Partial Public Class Form1
                 Do Until f = True
                     For i = 0 To datatab.Rows.Count - 1
 
-                        If c = str(i) Then
+                        If newId = str(i) Then
                             f = True
                         End If
                     Next
                     If f = True Then
 
 
-                        c = cc + ui.ToString()
+                        newId = idPrefix + idNumber.ToString()
 
-                        ui = ui + 1
+                        idNumber = idNumber + 1
 
                         f = False
                     Else
@@ -199,7 +199,7 @@ Partial Public Class Form1
                         f = True
                     End If
                 Loop
-                UID.Text = c
+                UID.Text = newId
             Catch ex As Exception
 
                 MsgBox(ex.Message, MsgBoxStyle.Information, "hrms")
@@ -256,9 +256,9 @@ Partial Public Class Form1
         Button3.Enabled = False
         PictureBox2.Enabled = False
         action = ""
-        edit = False
+        photoPicked = False
 
-        connecte()
+        connect()
         qry = "select * from imgtable where id='" & ListBox1.SelectedItem & "'"
         imagread(qry)
         PictureBox2.Image = img

@@ -109,11 +109,11 @@ Partial Public Class Form1
         For i = 0 To datatab.Rows.Count - 1
             If ListBox2.SelectedItem = Trim(datatab.Rows.Item(i)("empid").ToString) And _
                     DateTimePicker5.Value = Trim(datatab.Rows.Item(i)("dat").ToString) Then
-                Dim z = Trim(datatab.Rows.Item(i)("ATTENDANC").ToString)
+                Dim storedStatus = Trim(datatab.Rows.Item(i)("ATTENDANC").ToString)
                 ' Any stored value other than "P" is shown as absent.
-                If z = "P" Then
+                If storedStatus = "P" Then
                     RadioButton1.Checked = True
-                    status.Text = z
+                    status.Text = storedStatus
 
                 Else
                     RadioButton2.Checked = True
@@ -135,12 +135,12 @@ Partial Public Class Form1
             ' Oracle's to_char(dat,'mon') gives a lowercase three-letter month, so T9MONTH items
             ' must be in that form, such as "jan". The year is not filtered, so the same month
             ' from every year is counted together.
-            Dim sql = "select count(*) status from emp_attendanc  where to_char(dat,'mon')='" & SqlEscape(T9MONTH.SelectedItem) & "' and empid='" & SqlEscape(ListBox3.SelectedItem) & "' and ATTENDANC='P'"
-            CMD.GETCOM(sql)
+            Dim presentSql = "select count(*) status from emp_attendanc  where to_char(dat,'mon')='" & SqlEscape(T9MONTH.SelectedItem) & "' and empid='" & SqlEscape(ListBox3.SelectedItem) & "' and ATTENDANC='P'"
+            CMD.GETCOM(presentSql)
 
             Label44.Text = Trim(datatab.Rows.Item(0)("status").ToString)
-            Dim sql1 = "select count(*) status from emp_attendanc  where to_char(dat,'mon')='" & SqlEscape(T9MONTH.SelectedItem) & "' and empid='" & SqlEscape(ListBox3.SelectedItem) & "' and ATTENDANC='A'"
-            CMD.GETCOM(sql1)
+            Dim absentSql = "select count(*) status from emp_attendanc  where to_char(dat,'mon')='" & SqlEscape(T9MONTH.SelectedItem) & "' and empid='" & SqlEscape(ListBox3.SelectedItem) & "' and ATTENDANC='A'"
+            CMD.GETCOM(absentSql)
 
             Label88.Text = Trim(datatab.Rows.Item(0)("status").ToString)
         Catch ex As Exception
@@ -389,17 +389,17 @@ Partial Public Class Form1
             Catch ex As Exception
 
             End Try
-            Dim chln As Integer
-            chln = Len(MOB.Text)
-            If chln <= 10 Then
+            Dim length As Integer
+            length = Len(MOB.Text)
+            If length <= 10 Then
                 ' Val drops leading zeros, so a reverted value can lose them: "0712345678" is kept
-                ' as 712345678. mobb is shared with mo, so the last accepted entry in either box
-                ' is the one restored.
-                mobb = Val(MOB.Text)
+                ' as 712345678. acceptedMobile is shared with mo, so the last accepted entry in either
+                ' box is the one restored.
+                acceptedMobile = Val(MOB.Text)
             Else
                 ' Writing the old value back fires this handler again. The restored text is at
                 ' most 10 characters, so it stops after one pass.
-                MOB.Text = mobb
+                MOB.Text = acceptedMobile
             End If
         End If
     End Sub
@@ -416,15 +416,15 @@ Partial Public Class Form1
                 End If
             Catch ex As Exception
             End Try
-            Dim chln As Integer
+            Dim length As Integer
             Try
-                chln = Len(TEL.Text)
+                length = Len(TEL.Text)
                 ' Seven characters is the limit for a telephone number. Longer text reverts to
-                ' cont, which is shared with t6tel.
-                If chln <= 7 Then
-                    cont = Val(TEL.Text)
+                ' acceptedTelephone, which is shared with t6tel.
+                If length <= 7 Then
+                    acceptedTelephone = Val(TEL.Text)
                 Else
-                    TEL.Text = cont
+                    TEL.Text = acceptedTelephone
                 End If
             Catch ex As Exception
             End Try
@@ -459,24 +459,24 @@ Partial Public Class Form1
     End Sub
 
     Private Sub mo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles mo.TextChanged
-        Dim chln As Integer
-        chln = Len(mo.Text)
-        If chln <= 10 Then
-            mobb = Val(mo.Text)
+        Dim length As Integer
+        length = Len(mo.Text)
+        If length <= 10 Then
+            acceptedMobile = Val(mo.Text)
         Else
-            mo.Text = mobb
+            mo.Text = acceptedMobile
         End If
     End Sub
 
     Private Sub t6tel_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles t6tel.TextChanged
-        Dim chln As Integer
+        Dim length As Integer
 
-        chln = Len(t6tel.Text)
-        If chln <= 7 Then
-            cont = Val(t6tel.Text)
+        length = Len(t6tel.Text)
+        If length <= 7 Then
+            acceptedTelephone = Val(t6tel.Text)
         Else
 
-            t6tel.Text = cont
+            t6tel.Text = acceptedTelephone
         End If
     End Sub
 

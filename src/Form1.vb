@@ -14,11 +14,11 @@ Partial Public Class Form1
     ''' </summary>
     Dim path As String = Application.StartupPath + "\IMAGE\hrm_logo1.JPG"
     Dim ROWNO As Integer = 0
-    Public ui As Integer = 0
-    Dim c As String = ""
-    Dim cc As String = ""
+    Public idNumber As Integer = 0
+    Dim newId As String = ""
+    Dim idPrefix As String = ""
     Dim ADNEW As Boolean = False
-    Dim edit As Boolean = False
+    Dim photoPicked As Boolean = False
     Dim action As String = ""
     Dim max As Integer = 100
 

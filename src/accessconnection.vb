@@ -4,8 +4,8 @@ Imports Npgsql
 ''' The database of photos, as Form1 reaches it through acc: the operations of the database module.
 ''' </summary>
 Public Class accessconnection
-    Public Sub connecte()
-        database.connecte()
+    Public Sub connect()
+        database.connect()
     End Sub
 
     Public ReadOnly Property con() As NpgsqlConnection

@@ -4,7 +4,7 @@ Imports NpgsqlTypes
 
 ''' <summary>
 ''' The program's shared state and its database operations. PostgreSQL stands in both for the
-''' Oracle database (GETCON, GETCOM, datatab) and for the Access database of photos (connecte, con,
+''' Oracle database (GETCON, GETCOM, datatab) and for the Access database of photos (connect, con,
 ''' del, imag, imagread, data, img); My.Settings.ConnectionString points at it.
 ''' </summary>
 Module database
@@ -15,8 +15,8 @@ Module database
     Public img As Image
     Public qry As String
     ' The last accepted text of the boxes whose handlers put it back when too long.
-    Public a As String
-    Public mobb, cont As Double
+    Public acceptedText As String
+    Public acceptedMobile, acceptedTelephone As Double
 
     ''' <summary>
     ''' Opens the connection to the main database once. GETCOM calls it too, since it can run before
@@ -60,7 +60,7 @@ Module database
     ''' <summary>
     ''' Opens con, the connection to the photos, which the caller closes.
     ''' </summary>
-    Public Sub connecte()
+    Public Sub connect()
         con = New NpgsqlConnection(My.Settings.ConnectionString)
         con.Open()
     End Sub
